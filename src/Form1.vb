@@ -11,12 +11,12 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim objAcc As DvApi32.Account = Nothing
         Try
             Dim vid As Double
             Dim objDV As DvApi32.DavidAPI
             objDV = CreateObject("DVOBJAPILib.DvISEAPI")
             objDV.LoginOptions = DvLoginOptions.dvDisableWaitForStartedSites
-            Dim objAcc As DvApi32.Account
             objAcc = objDV.Logon
             Dim res As Double
             Dim hs As String()
@@ -40,14 +40,14 @@ Public Class Form1
             Else
 
                 ' String hash codes can differ between .NET runtimes and bitness.
-                Dim i As Integer = objAcc.Description.GetHashCode
+                Dim i As Long = objAcc.Description.GetHashCode
 
                 i += 4543
                 i -= 222000403
                 If i < 0 Then
                     i *= -1
                 End If
-                ' Keeps the ID at ten digits, since Integer tops out at 2147483647.
+                ' Keeps the ID at ten digits, since i tops out at 2369479508.
                 If i < 1000000000 Then
                     i += 1000000000
                 End If
@@ -60,6 +60,7 @@ Public Class Form1
 
         Catch ex As Exception
             ' Every failure lands here, including overflow and parse errors.
+            If Not objAcc Is Nothing Then objAcc.Logoff()
             MsgBox("Diese Funktion wird von Ihren Computer nicht unterstützt wenn kein Infocenter installiert ist.", MsgBoxStyle.Critical + MsgBoxStyle.OKOnly, "Fehlermeldung")
         End Try
 

@@ -40,11 +40,14 @@ Public Class Form1Tests
         Assert.Null(boxTitle)
     End Sub
 
-    <Fact>
-    Public Sub OlderVersionIdIsTenDigitsFromDescription()
-        Dim id As String = ShowForm1("6", Nothing, "Zentrale Hamburg")
+    ' Under Mono the hash code of "Technik" lies near the lower end of the Integer range.
+    <Theory>
+    <InlineData("Zentrale Hamburg")>
+    <InlineData("Technik")>
+    Public Sub OlderVersionIdIsTenDigitsFromDescription(ByVal description As String)
+        Dim id As String = ShowForm1("6", Nothing, description)
         Assert.Matches("^[0-9]{10}$", id)
-        Assert.Equal(id, ShowForm1("6", Nothing, "Zentrale Hamburg"))
+        Assert.Equal(id, ShowForm1("6", Nothing, description))
     End Sub
 
     <Theory>
