@@ -20,10 +20,8 @@ Public Class Form1
             objAcc = objDV.Logon
             Dim res As Double
             Dim hs As String()
-            ReDim hs(2)
             If objDV.MajorVersion >= 7 Then
-                hs(0) = objAcc.SiteInformation.SiteID
-                hs = hs(0).Split(Chr(45))
+                hs = objAcc.SiteInformation.SiteID.Split("-"c)
                 ' Both parts are strings, so + joins them before the Double conversion: "12-34"
                 ' gives 1234, doubled 2468, minus 33243224 is -33240756, flipped to 33240756.
                 ' Fewer than two parts or non-numeric text throws.
