@@ -19,13 +19,13 @@ Public Class Form1
             objDV.LoginOptions = DvLoginOptions.dvDisableWaitForStartedSites
             objAcc = objDV.Logon
             Dim res As Double
-            Dim hs As String()
+            Dim siteIdParts As String()
             If objDV.MajorVersion >= 7 Then
-                hs = objAcc.SiteInformation.SiteID.Split("-"c)
+                siteIdParts = objAcc.SiteInformation.SiteID.Split("-"c)
                 ' Both parts are strings, so + joins them before the Double conversion: "12-34"
                 ' gives 1234, doubled 2468, minus 33243224 is -33240756, flipped to 33240756.
                 ' Fewer than two parts or non-numeric text throws.
-                res = hs(0) + hs(1)
+                res = siteIdParts(0) + siteIdParts(1)
                 res *= 2
                 res -= 33243224
                 If res < 0 Then
@@ -38,19 +38,19 @@ Public Class Form1
             Else
 
                 ' String hash codes can differ between .NET runtimes and bitness.
-                Dim i As Long = objAcc.Description.GetHashCode
+                Dim hash As Long = objAcc.Description.GetHashCode
 
-                i += 4543
-                i -= 222000403
-                If i < 0 Then
-                    i *= -1
+                hash += 4543
+                hash -= 222000403
+                If hash < 0 Then
+                    hash *= -1
                 End If
-                ' Keeps the ID at ten digits, since i tops out at 2369479508.
-                If i < 1000000000 Then
-                    i += 1000000000
+                ' Keeps the ID at ten digits, since hash tops out at 2369479508.
+                If hash < 1000000000 Then
+                    hash += 1000000000
                 End If
 
-                vid = i
+                vid = hash
             End If
 
             objAcc.Logoff()
